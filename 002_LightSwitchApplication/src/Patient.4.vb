@@ -21,7 +21,7 @@ Partial Public NotInheritable Class Patient
                 ' setting it can return a value that differs from the one assigned. Compare
                 ' dates only after the same truncation. A null v also goes through
                 ' TruncateDate.
-                d.ImplementationEntity.dvaexp = TruncateDate(v)
+                d.ImplementationEntity.dvaexp = BusinessDetails(Of Patient, Patient.DetailsClass).TruncateDate(v)
             End Sub
 
             ''' <summary>
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class Patient
                 ' Like dvaexp, hccpensexp is passed through TruncateDate on write and returned
                 ' unchanged on read. Any further date field should follow the same rule, so
                 ' that all dates on this entity share one precision.
-                d.ImplementationEntity.hccpensexp = TruncateDate(v)
+                d.ImplementationEntity.hccpensexp = BusinessDetails(Of Patient, Patient.DetailsClass).TruncateDate(v)
             End Sub
 
             Private Shared Sub _hccpensexp_OnValueChanged(e As Patient)
@@ -725,6 +725,499 @@ Partial Public NotInheritable Class Patient
                 d.ImplementationEntity.nextofkinphone = v
             End Sub
 
+            Private Shared Sub _nextofkinphone_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employer_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employer, sf)
+            End Sub
+
+            Private Shared Function _employer_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employer_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employer_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.employer
+            End Function
+
+            Private Shared Sub _employer_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.employer = v
+            End Sub
+
+            Private Shared Sub _employer_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employerstreet1_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employerstreet1, sf)
+            End Sub
+
+            Private Shared Function _employerstreet1_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employerstreet1_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employerstreet1_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.employerstreet1
+            End Function
+
+            Private Shared Sub _employerstreet1_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.employerstreet1 = v
+            End Sub
+
+            Private Shared Sub _employerstreet1_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employerstreet2_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employerstreet2, sf)
+            End Sub
+
+            Private Shared Function _employerstreet2_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employerstreet2_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employerstreet2_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.employerstreet2
+            End Function
+
+            Private Shared Sub _employerstreet2_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.employerstreet2 = v
+            End Sub
+
+            Private Shared Sub _employerstreet2_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employersuburb_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employersuburb, sf)
+            End Sub
+
+            Private Shared Function _employersuburb_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employersuburb_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employersuburb_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.employersuburb
+            End Function
+
+            Private Shared Sub _employersuburb_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.employersuburb = v
+            End Sub
+
+            Private Shared Sub _employersuburb_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employerpostcode_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Nullable(Of Short)).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employerpostcode, sf)
+            End Sub
+
+            Private Shared Function _employerpostcode_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employerpostcode_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employerpostcode_GetImplementationValue(d As Patient.DetailsClass) As Nullable(Of Short)
+                Return d.ImplementationEntity.employerpostcode
+            End Function
+
+            Private Shared Sub _employerpostcode_SetImplementationValue(d As Patient.DetailsClass, v As Nullable(Of Short))
+                d.ImplementationEntity.employerpostcode = v
+            End Sub
+
+            Private Shared Sub _employerpostcode_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employerphone_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employerphone, sf)
+            End Sub
+
+            Private Shared Function _employerphone_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employerphone_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employerphone_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.employerphone
+            End Function
+
+            Private Shared Sub _employerphone_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.employerphone = v
+            End Sub
+
+            Private Shared Sub _employerphone_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _employercontact_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._employercontact, sf)
+            End Sub
+
+            Private Shared Function _employercontact_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _employercontact_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _employercontact_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.employercontact
+            End Function
+
+            Private Shared Sub _employercontact_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.employercontact = v
+            End Sub
+
+            Private Shared Sub _employercontact_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _photo_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Byte()).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._photo, sf)
+            End Sub
+
+            Private Shared Function _photo_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _photo_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _photo_GetImplementationValue(d As Patient.DetailsClass) As Byte()
+                Return d.ImplementationEntity.photo
+            End Function
+
+            Private Shared Sub _photo_SetImplementationValue(d As Patient.DetailsClass, v As Byte())
+                d.ImplementationEntity.photo = v
+            End Sub
+
+            Private Shared Sub _photo_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _firstvisit_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Nullable(Of DateTime)).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._firstvisit, sf)
+            End Sub
+
+            Private Shared Function _firstvisit_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _firstvisit_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _firstvisit_GetImplementationValue(d As Patient.DetailsClass) As Nullable(Of DateTime)
+                Return d.ImplementationEntity.firstvisit
+            End Function
+
+            Private Shared Sub _firstvisit_SetImplementationValue(d As Patient.DetailsClass, v As Nullable(Of DateTime))
+                d.ImplementationEntity.firstvisit = BusinessDetails(Of Patient, Patient.DetailsClass).TruncateDate(v)
+            End Sub
+
+            Private Shared Sub _firstvisit_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _createdate_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Nullable(Of DateTime)).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._createdate, sf)
+            End Sub
+
+            Private Shared Function _createdate_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _createdate_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _createdate_GetImplementationValue(d As Patient.DetailsClass) As Nullable(Of DateTime)
+                Return d.ImplementationEntity.createdate
+            End Function
+
+            Private Shared Sub _createdate_SetImplementationValue(d As Patient.DetailsClass, v As Nullable(Of DateTime))
+                d.ImplementationEntity.createdate = BusinessDetails(Of Patient, Patient.DetailsClass).TruncateDate(v)
+            End Sub
+
+            Private Shared Sub _createdate_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _createdby_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._createdby, sf)
+            End Sub
+
+            Private Shared Function _createdby_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _createdby_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _createdby_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.createdby
+            End Function
+
+            Private Shared Sub _createdby_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.createdby = v
+            End Sub
+
+            Private Shared Sub _createdby_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _lastmodifieddate_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Nullable(Of DateTime)).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._lastmodifieddate, sf)
+            End Sub
+
+            Private Shared Function _lastmodifieddate_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _lastmodifieddate_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _lastmodifieddate_GetImplementationValue(d As Patient.DetailsClass) As Nullable(Of DateTime)
+                Return d.ImplementationEntity.lastmodifieddate
+            End Function
+
+            Private Shared Sub _lastmodifieddate_SetImplementationValue(d As Patient.DetailsClass, v As Nullable(Of DateTime))
+                d.ImplementationEntity.lastmodifieddate = BusinessDetails(Of Patient, Patient.DetailsClass).TruncateDate(v)
+            End Sub
+
+            Private Shared Sub _lastmodifieddate_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _lastmodifiedby_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._lastmodifiedby, sf)
+            End Sub
+
+            Private Shared Function _lastmodifiedby_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _lastmodifiedby_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _lastmodifiedby_GetImplementationValue(d As Patient.DetailsClass) As String
+                Return d.ImplementationEntity.lastmodifiedby
+            End Function
+
+            Private Shared Sub _lastmodifiedby_SetImplementationValue(d As Patient.DetailsClass, v As String)
+                d.ImplementationEntity.lastmodifiedby = v
+            End Sub
+
+            Private Shared Sub _lastmodifiedby_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _isActive_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Nullable(Of Boolean)).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._isActive, sf)
+            End Sub
+
+            Private Shared Function _isActive_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _isActive_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _isActive_GetImplementationValue(d As Patient.DetailsClass) As Nullable(Of Boolean)
+                Return d.ImplementationEntity.isActive
+            End Function
+
+            Private Shared Sub _isActive_SetImplementationValue(d As Patient.DetailsClass, v As Nullable(Of Boolean))
+                d.ImplementationEntity.isActive = v
+            End Sub
+
+            Private Shared Sub _isActive_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _SummaryName_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityComputedProperty(Of Patient, Patient.DetailsClass, String).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._SummaryName, sf)
+            End Sub
+
+            Private Shared Sub _SummaryName_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _SummaryName_ComputeValue(e As Patient) As String
+                Dim result As String = Nothing
+                e.SummaryName_Compute(result)
+                Return result
+            End Function
+
+            Private Shared Sub _Age_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityComputedProperty(Of Patient, Patient.DetailsClass, Integer).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._Age, sf)
+            End Sub
+
+            Private Shared Sub _Age_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            Private Shared Function _Age_ComputeValue(e As Patient) As Integer
+                Dim result As Integer = 0
+                e.Age_Compute(result)
+                Return result
+            End Function
+
+            Private Shared Sub _Allergies_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityCollectionProperty(Of Patient, Patient.DetailsClass, Allergy).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._Allergies, sf)
+            End Sub
+
+            Private Shared Function _Allergies_GetReferencedEntities(d As Patient.DetailsClass) As Global.System.Collections.Generic.IEnumerable(Of Allergy)
+                Return d.GetReferencedEntities(Of Allergy, Allergy.DetailsClass)(Allergies)
+            End Function
+
+            Private Shared Function _Allergies_GetEntityCollection(d As Patient.DetailsClass) As Global.System.Collections.IEnumerable
+                Return d.ImplementationEntity.Allergies
+            End Function
+
+            Private Shared Sub _Patient_More_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityReferenceProperty(Of Patient, Patient.DetailsClass, Global.LightSwitchApplication.Patient_More).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._Patient_More, sf)
+            End Sub
+
+            Private Shared Function _Patient_More_ComputeIsReadOnly(e As Patient) As Boolean
+                Dim c As Boolean = False
+                Return c
+            End Function
+
+            Private Shared Sub _Patient_More_Validate(e As Patient, r As EntityValidationResultsBuilder)
+            End Sub
+
+            ''' <summary>
+            ''' Returns the raw implementation object, not a Patient_More.
+            ''' </summary>
+            Private Shared Function _Patient_More_GetCoreImplementationValue(d As Patient.DetailsClass) As Global.Microsoft.LightSwitch.Internal.IEntityImplementation
+                Return d.ImplementationEntity.Patient_More
+            End Function
+
+            Private Shared Function _Patient_More_GetImplementationValue(d As Patient.DetailsClass) As Global.LightSwitchApplication.Patient_More
+                Return d.GetImplementationValue(Of Global.LightSwitchApplication.Patient_More, Global.LightSwitchApplication.Patient_More.DetailsClass)(Patient_More, d._Patient_More)
+            End Function
+
+            Private Shared Sub _Patient_More_SetImplementationValue(d As Patient.DetailsClass, v As Global.LightSwitchApplication.Patient_More)
+                d.SetImplementationValue(Of Global.LightSwitchApplication.Patient_More, Global.LightSwitchApplication.Patient_More.DetailsClass)(Patient_More, d._Patient_More,
+                    New Action(Of Patient.DetailsClass.IImplementation, Global.Microsoft.LightSwitch.Internal.IEntityImplementation)(Sub(i, ev) i.Patient_More = ev),
+                    v)
+            End Sub
+
+            Private Shared Sub _Patient_More_Refresh(d As Patient.DetailsClass)
+                d.RefreshNavigationProperty(Of Global.LightSwitchApplication.Patient_More)(Patient_More, d._Patient_More)
+            End Sub
+
+            Private Shared Sub _Patient_More_OnValueChanged(e As Patient)
+            End Sub
+
+            Private Shared Sub _Medications_Stub(c As DetailsCallback(Of Patient.DetailsClass, EntityCollectionProperty(Of Patient, Patient.DetailsClass, Medication).Data), d As Patient.DetailsClass, sf As Object)
+                c.Invoke(d, d._Medications, sf)
+            End Sub
+
+            Private Shared Function _Medications_GetReferencedEntities(d As Patient.DetailsClass) As Global.System.Collections.Generic.IEnumerable(Of Medication)
+                Return d.GetReferencedEntities(Of Medication, Medication.DetailsClass)(Medications)
+            End Function
+
+            Private Shared Function _Medications_GetEntityCollection(d As Patient.DetailsClass) As Global.System.Collections.IEnumerable
+                Return d.ImplementationEntity.Medications
+            End Function
+
         End Class
+
+        ''' <summary>
+        ''' Contract for the object that holds the actual values. Allergies and Medications are the
+        ''' implementation objects of the linked Allergy and Medication records.
+        ''' </summary>
+        Public Interface IImplementation
+            Inherits Global.Microsoft.LightSwitch.Internal.IEntityImplementation
+
+            Property patientno() As Integer
+            Property surname() As String
+            Property givennames() As String
+            Property firstname() As String
+            Property middlename() As String
+            Property salutation() As String
+            Property prefname() As String
+            Property street1() As String
+            Property street2() As String
+            Property suburb() As String
+            Property postcode() As Nullable(Of Short)
+            Property mailingname() As String
+            Property mailingstreet1() As String
+            Property mailingstreet2() As String
+            Property mailingsuburb() As String
+            Property mailingpostcode() As Nullable(Of Short)
+            Property phoneh() As String
+            Property phonew() As String
+            Property phonem() As String
+            Property phonef() As String
+            Property email() As String
+            Property sex() As String
+            Property dob() As Nullable(Of DateTime)
+            Property death() As Nullable(Of DateTime)
+            Property medicareno() As String
+            Property medicareexp() As Nullable(Of DateTime)
+            Property subnum() As Nullable(Of Short)
+            Property dvano() As String
+            Property dvaexp() As Nullable(Of DateTime)
+            Property dvacat() As String
+            Property hccpensno() As String
+            Property hccpensexp() As Nullable(Of DateTime)
+            Property ethnicityno() As Nullable(Of Integer)
+            Property occupation() As String
+            Property usualdoctoruserno() As Nullable(Of Integer)
+            Property doctorid() As Nullable(Of Integer)
+            Property doctorno() As Nullable(Of Integer)
+            Property healthfundno() As Nullable(Of Integer)
+            Property fundmember() As String
+            Property fundupi() As String
+            Property maritalstatus() As String
+            Property labourforcestatus() As Nullable(Of Short)
+            Property privacycontact() As Nullable(Of Short)
+            Property privacynotes() As String
+            Property notes() As String
+            Property notes2() As String
+            Property notes3() As String
+            Property notes4() As String
+            Property notes5() As String
+            Property nextofkinrelationshipno() As Nullable(Of Integer)
+            Property nextofkin() As String
+            Property nextofkinstreet1() As String
+            Property nextofkinstreet2() As String
+            Property nextofkinsuburb() As String
+            Property nextofkinpostcode() As Nullable(Of Short)
+            Property nextofkinphone() As String
+            Property employer() As String
+            Property employerstreet1() As String
+            Property employerstreet2() As String
+            Property employersuburb() As String
+            Property employerpostcode() As Nullable(Of Short)
+            Property employerphone() As String
+            Property employercontact() As String
+            Property photo() As Byte()
+            Property firstvisit() As Nullable(Of DateTime)
+            Property createdate() As Nullable(Of DateTime)
+            Property createdby() As String
+            Property lastmodifieddate() As Nullable(Of DateTime)
+            Property lastmodifiedby() As String
+            Property isActive() As Nullable(Of Boolean)
+            ReadOnly Property Allergies() As Global.System.Collections.IEnumerable
+            Property Patient_More() As Global.Microsoft.LightSwitch.Internal.IEntityImplementation
+            ReadOnly Property Medications() As Global.System.Collections.IEnumerable
+        End Interface
     End Class
 End Class

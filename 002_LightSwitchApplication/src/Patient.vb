@@ -553,4 +553,366 @@ Partial Public NotInheritable Class Patient
             Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.maritalstatus, value)
         End Set
     End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property labourforcestatus As System.Nullable(Of Short)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.labourforcestatus)
+        End Get
+        Set(ByVal value As System.Nullable(Of Short))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.labourforcestatus, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property privacycontact As System.Nullable(Of Short)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.privacycontact)
+        End Get
+        Set(ByVal value As System.Nullable(Of Short))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.privacycontact, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property privacynotes As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.privacynotes)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.privacynotes, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property notes As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property notes2 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes2)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes2, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property notes3 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes3)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes3, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property notes4 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes4)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes4, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property notes5 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes5)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.notes5, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkinrelationshipno As System.Nullable(Of Integer)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Integer))(Me, DetailsClass.PropertySetProperties.nextofkinrelationshipno)
+        End Get
+        Set(ByVal value As System.Nullable(Of Integer))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Integer))(Me, DetailsClass.PropertySetProperties.nextofkinrelationshipno, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkin As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkin)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkin, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkinstreet1 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinstreet1)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinstreet1, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkinstreet2 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinstreet2)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinstreet2, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkinsuburb As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinsuburb)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinsuburb, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkinpostcode As System.Nullable(Of Short)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.nextofkinpostcode)
+        End Get
+        Set(ByVal value As System.Nullable(Of Short))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.nextofkinpostcode, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property nextofkinphone As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinphone)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.nextofkinphone, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employer As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.employer)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.employer, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employerstreet1 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.employerstreet1)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.employerstreet1, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employerstreet2 As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.employerstreet2)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.employerstreet2, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employersuburb As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.employersuburb)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.employersuburb, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employerpostcode As System.Nullable(Of Short)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.employerpostcode)
+        End Get
+        Set(ByVal value As System.Nullable(Of Short))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Short))(Me, DetailsClass.PropertySetProperties.employerpostcode, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employerphone As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.employerphone)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.employerphone, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property employercontact As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.employercontact)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.employercontact, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property photo As Byte()
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of Byte())(Me, DetailsClass.PropertySetProperties.photo)
+        End Get
+        Set(ByVal value As Byte())
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of Byte())(Me, DetailsClass.PropertySetProperties.photo, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property firstvisit As System.Nullable(Of Date)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.firstvisit)
+        End Get
+        Set(ByVal value As System.Nullable(Of Date))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.firstvisit, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property createdate As System.Nullable(Of Date)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.createdate)
+        End Get
+        Set(ByVal value As System.Nullable(Of Date))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.createdate, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property createdby As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.createdby)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.createdby, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property lastmodifieddate As System.Nullable(Of Date)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.lastmodifieddate)
+        End Get
+        Set(ByVal value As System.Nullable(Of Date))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.lastmodifieddate, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property lastmodifiedby As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.lastmodifiedby)
+        End Get
+        Set(ByVal value As String)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of String)(Me, DetailsClass.PropertySetProperties.lastmodifiedby, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property isActive As System.Nullable(Of Boolean)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Boolean))(Me, DetailsClass.PropertySetProperties.isActive)
+        End Get
+        Set(ByVal value As System.Nullable(Of Boolean))
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Boolean))(Me, DetailsClass.PropertySetProperties.isActive, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public ReadOnly Property SummaryName As String
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of String)(Me, DetailsClass.PropertySetProperties.SummaryName)
+        End Get
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public ReadOnly Property Age As Integer
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of Integer)(Me, DetailsClass.PropertySetProperties.Age)
+        End Get
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public ReadOnly Property Allergies As Global.System.Collections.Generic.IEnumerable(Of Allergy)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of Global.System.Collections.Generic.IEnumerable(Of Allergy))(Me, DetailsClass.PropertySetProperties.Allergies)
+        End Get
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public Property Patient_More As Global.LightSwitchApplication.Patient_More
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of Global.LightSwitchApplication.Patient_More)(Me, DetailsClass.PropertySetProperties.Patient_More)
+        End Get
+        Set(ByVal value As Global.LightSwitchApplication.Patient_More)
+            Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of Global.LightSwitchApplication.Patient_More)(Me, DetailsClass.PropertySetProperties.Patient_More, value)
+        End Set
+    End Property
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+    Public ReadOnly Property Medications As Global.System.Collections.Generic.IEnumerable(Of Medication)
+        Get
+            Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of Global.System.Collections.Generic.IEnumerable(Of Medication))(Me, DetailsClass.PropertySetProperties.Medications)
+        End Get
+    End Property
 End Class
