@@ -2,7 +2,7 @@
 ''' Does the host's part: opens a DataWorkspace over the server data service, adds one patient
 ''' from the arguments, saves it and reads it back by its number.
 ''' </summary>
-Module Program
+Public Module Program
     Function Main(args As String()) As Integer
         If args.Length < 2 Then
             Console.Error.WriteLine("usage: Example SURNAME FIRSTNAME [PREFNAME] [DOB as yyyy-MM-dd]")
