@@ -73,6 +73,9 @@ Public Class RecordTests
         Assert.Same(p, m.patient)
         Assert.Empty(other.Medications)
         Assert.Empty(other.Allergies)
+        a.Patient = other
+        Assert.Empty(p.Allergies)
+        Assert.Equal({a}, other.Allergies)
 
         _data.SaveChanges()
         Assert.Equal({m}, p.Medications)
@@ -92,6 +95,11 @@ Public Class RecordTests
         Dim qm As Patient_More = _data.Patient_Mores.AddNew()
         q.Patient_More = qm
         Assert.Same(q, qm.Patient)
+
+        p.Patient_More = qm
+        Assert.Same(p, qm.Patient)
+        Assert.Null(q.Patient_More)
+        Assert.Null(pm.Patient)
     End Sub
 
 End Class
