@@ -67,7 +67,7 @@ Namespace Microsoft.LightSwitch.Framework.Base
             End Set
         End Property
 
-        Friend ReadOnly Property DataService As IDataService Implements ITrackedEntity.DataService
+        Friend ReadOnly Property DataService As IDataService
             Get
                 Return _entitySet?.DataService
             End Get
@@ -206,8 +206,7 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
         ''' The entity that a reference holds, from the implementation object it links to.
         ''' </summary>
         Public Function GetImplementationValue(Of T As EntityObject(Of T, TD), TD As {EntityDetails(Of T, TD), New})(entry As EntityReferenceProperty(Of TEntity, TDetails, T).Entry, data As EntityReferenceProperty(Of TEntity, TDetails, T).Data) As T
-            data.Value = Owners.EntityOf(Of T)(entry.GetCoreImplementationValue(Self))
-            Return data.Value
+            Return Owners.EntityOf(Of T)(entry.GetCoreImplementationValue(Self))
         End Function
 
         ''' <summary>
@@ -215,11 +214,13 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
         ''' </summary>
         Public Sub SetImplementationValue(Of T As EntityObject(Of T, TD), TD As {EntityDetails(Of T, TD), New})(entry As EntityReferenceProperty(Of TEntity, TDetails, T).Entry, data As EntityReferenceProperty(Of TEntity, TDetails, T).Data, setter As Action(Of TImplementation, IEntityImplementation), value As T)
             setter(_implementation, If(value Is Nothing, Nothing, DirectCast(value.Details.ImplementationObject, IEntityImplementation)))
-            data.Value = value
         End Sub
 
+        ''' <summary>
+        ''' A reference is read anew from the implementation on every get, so nothing is held
+        ''' that would need refreshing.
+        ''' </summary>
         Public Sub RefreshNavigationProperty(Of T As Class)(entry As EntityReferenceProperty(Of TEntity, TDetails, T).Entry, data As EntityReferenceProperty(Of TEntity, TDetails, T).Data)
-            data.Value = Owners.EntityOf(Of T)(entry.GetCoreImplementationValue(Self))
         End Sub
 
         ''' <summary>

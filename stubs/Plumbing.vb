@@ -19,7 +19,6 @@ Namespace Microsoft.LightSwitch.Details.Framework.Base
     ''' </summary>
     Friend Interface ITrackedEntity
         Property State As EntityState
-        ReadOnly Property DataService As IDataService
         Sub GenerateKeys(nextKey As Func(Of Integer))
     End Interface
 

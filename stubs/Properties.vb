@@ -59,10 +59,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
 
         Public NotInheritable Class Data
             Friend Item As EntityReferenceProperty(Of TEntity, TDetails, T)
-            ''' <summary>
-            ''' The entity last read or set through the reference.
-            ''' </summary>
-            Friend Value As T
         End Class
 
         Public NotInheritable Class Entry
@@ -72,7 +68,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Private ReadOnly _getCoreImplementationValue As Func(Of TDetails, IEntityImplementation)
             Private ReadOnly _getImplementationValue As Func(Of TDetails, T)
             Private ReadOnly _setImplementationValue As Action(Of TDetails, T)
-            Private ReadOnly _refresh As Action(Of TDetails)
             Private ReadOnly _onValueChanged As Action(Of TEntity)
 
             Public Sub New(name As String, stub As DetailsStub(Of TDetails, Data), computeIsReadOnly As Func(Of TEntity, Boolean), validate As Action(Of TEntity, EntityValidationResultsBuilder), getCoreImplementationValue As Func(Of TDetails, IEntityImplementation), getImplementationValue As Func(Of TDetails, T), setImplementationValue As Action(Of TDetails, T), refresh As Action(Of TDetails), onValueChanged As Action(Of TEntity))
@@ -80,7 +75,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
                 _getCoreImplementationValue = getCoreImplementationValue
                 _getImplementationValue = getImplementationValue
                 _setImplementationValue = setImplementationValue
-                _refresh = refresh
                 _onValueChanged = onValueChanged
             End Sub
 
@@ -105,7 +99,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             Friend Sub SetValue(details As TDetails, value As Object) Implements IWritableEntry(Of TDetails).SetValue
                 GetItem(details)
                 _setImplementationValue(details, DirectCast(value, T))
-                _refresh(details)
                 _onValueChanged(details.Entity)
             End Sub
         End Class
