@@ -1,14 +1,6 @@
 ' Stand-in for the LightSwitch runtime: the data service, its entity sets and its query methods,
 ' kept in memory for the life of the data service. Nothing is written to disk.
 
-Imports System.Reflection
-Imports System.Runtime.CompilerServices
-Imports Microsoft.LightSwitch
-Imports Microsoft.LightSwitch.Details.Framework
-Imports Microsoft.LightSwitch.Details.Framework.Base
-Imports Microsoft.LightSwitch.Framework
-Imports Microsoft.LightSwitch.Framework.Base
-
 Namespace Microsoft.LightSwitch.Framework.Base
 
     Public MustInherit Class DataService(Of TService As DataService(Of TService, TDetails), TDetails As {DataServiceDetails(Of TService, TDetails), New})

@@ -1,14 +1,6 @@
 ' Stand-in for the LightSwitch runtime: entities, their details and their property slots, as the
 ' project's generated entity code calls them.
 
-Imports System.Runtime.CompilerServices
-Imports Microsoft.LightSwitch
-Imports Microsoft.LightSwitch.Details.Framework
-Imports Microsoft.LightSwitch.Details.Framework.Base
-Imports Microsoft.LightSwitch.Framework
-Imports Microsoft.LightSwitch.Framework.Base
-Imports Microsoft.LightSwitch.Internal
-
 Namespace Microsoft.LightSwitch.Framework.Base
 
     ''' <summary>

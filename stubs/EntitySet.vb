@@ -1,10 +1,6 @@
 ' Stand-in for the LightSwitch runtime: an entity set of a data service, holding the entities
 ' added to it and those saved, in memory for the life of the data service.
 
-Imports System.Runtime.CompilerServices
-Imports Microsoft.LightSwitch
-Imports Microsoft.LightSwitch.Details.Framework.Base
-
 Namespace Microsoft.LightSwitch.Framework
 
     Public NotInheritable Class EntitySet(Of TEntity As Class)

@@ -1,9 +1,6 @@
 ' Stand-in for the LightSwitch runtime: the runtime's own plumbing between the entities, their
 ' sets, the data service and the server's hooks. Nothing outside this assembly sees it.
 
-Imports System.Runtime.CompilerServices
-Imports Microsoft.LightSwitch
-
 Namespace Microsoft.LightSwitch.Details.Framework.Base
 
     Friend Enum EntityState

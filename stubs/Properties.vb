@@ -2,11 +2,6 @@
 ' details object keeps for it, filled through the entry's stub) and an Entry (its description,
 ' made once per type); an instance of the kind itself is the item that GetItem gives.
 
-Imports Microsoft.LightSwitch
-Imports Microsoft.LightSwitch.Details.Framework.Base
-Imports Microsoft.LightSwitch.Framework.Base
-Imports Microsoft.LightSwitch.Internal
-
 Namespace Microsoft.LightSwitch.Details.Framework
 
     Public NotInheritable Class EntityStorageProperty(Of TEntity As EntityObject(Of TEntity, TDetails), TDetails As {EntityDetails(Of TEntity, TDetails), New}, T)

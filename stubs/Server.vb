@@ -2,8 +2,6 @@
 ' permission checks and hooks to the runtime. Each registers itself under the data service type
 ' and its name; saves and queries of that data service run it.
 
-Imports Microsoft.LightSwitch.Details.Framework.Base
-
 Namespace Microsoft.LightSwitch.Details.Framework.Server
 
     Public NotInheritable Class EntitySetValidationResultsBuilder
