@@ -38,12 +38,10 @@ Namespace Microsoft.LightSwitch.Details.Framework
             End Function
 
             Friend Function GetValue(details As TDetails) As Object Implements IReadableEntry(Of TDetails).GetValue
-                GetItem(details)
                 Return _getImplementationValue(details)
             End Function
 
             Friend Sub SetValue(details As TDetails, value As Object) Implements IWritableEntry(Of TDetails).SetValue
-                GetItem(details)
                 _setImplementationValue(details, DirectCast(value, T))
                 _onValueChanged(details.Entity)
             End Sub
@@ -87,12 +85,10 @@ Namespace Microsoft.LightSwitch.Details.Framework
             End Function
 
             Friend Function GetValue(details As TDetails) As Object Implements IReadableEntry(Of TDetails).GetValue
-                GetItem(details)
                 Return _getImplementationValue(details)
             End Function
 
             Friend Sub SetValue(details As TDetails, value As Object) Implements IWritableEntry(Of TDetails).SetValue
-                GetItem(details)
                 _setImplementationValue(details, DirectCast(value, T))
                 _onValueChanged(details.Entity)
             End Sub
@@ -129,7 +125,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             ''' Computed anew on every read.
             ''' </summary>
             Friend Function GetValue(details As TDetails) As Object Implements IReadableEntry(Of TDetails).GetValue
-                GetItem(details)
                 Return _computeValue(details.Entity)
             End Function
         End Class
@@ -171,7 +166,6 @@ Namespace Microsoft.LightSwitch.Details.Framework
             End Function
 
             Friend Function GetValue(details As TDetails) As Object Implements IReadableEntry(Of TDetails).GetValue
-                GetItem(details)
                 Return _getReferencedEntities(details)
             End Function
         End Class
