@@ -143,9 +143,8 @@ Partial Public NotInheritable Class Allergy
         ''' has validation errors.
         ''' </summary>
         Private Shared Function __Allergy_AllowSaveWithErrors(ByVal entity As Allergy) As Boolean
-            Dim result As Boolean = False
 
-            Return result
+            Return False
         End Function
 
         Public Sub New()
@@ -291,8 +290,7 @@ Partial Public NotInheritable Class Allergy
             ''' Always False, so this check never makes the property read-only.
             ''' </summary>
             Private Shared Function _allergyno_ComputeIsReadOnly(ByVal e As Allergy) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -326,8 +324,7 @@ Partial Public NotInheritable Class Allergy
             End Sub
 
             Private Shared Function _patientno_ComputeIsReadOnly(ByVal e As Allergy) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _patientno_Validate(ByVal e As Allergy, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -349,8 +346,7 @@ Partial Public NotInheritable Class Allergy
             End Sub
 
             Private Shared Function _datecreated_ComputeIsReadOnly(ByVal e As Allergy) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _datecreated_Validate(ByVal e As Allergy, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -376,8 +372,7 @@ Partial Public NotInheritable Class Allergy
             End Sub
 
             Private Shared Function _Patient_ComputeIsReadOnly(ByVal e As Allergy) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Patient_Validate(ByVal e As Allergy, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)

@@ -111,9 +111,8 @@ Public NotInheritable Class DoctorDetail
         ''' has validation errors.
         ''' </summary>
         Private Shared Function __DoctorDetail_AllowSaveWithErrors(ByVal entity As DoctorDetail) As Boolean
-            Dim result As Boolean = False
 
-            Return result
+            Return False
         End Function
 
         Public Sub New()
@@ -219,8 +218,7 @@ Public NotInheritable Class DoctorDetail
             ''' Always False, so this check never makes the property read-only.
             ''' </summary>
             Private Shared Function _doctorno_ComputeIsReadOnly(ByVal e As DoctorDetail) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -254,8 +252,7 @@ Public NotInheritable Class DoctorDetail
             End Sub
 
             Private Shared Function _doctorid_ComputeIsReadOnly(ByVal e As DoctorDetail) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _doctorid_Validate(ByVal e As DoctorDetail, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)

@@ -281,9 +281,7 @@ Public NotInheritable Class Medication
         ''' has validation errors.
         ''' </summary>
         Private Shared Function __Medication_AllowSaveWithErrors(ByVal entity As Medication) As Boolean
-            Dim result As Boolean = False
-
-            Return result
+            Return False
         End Function
 
         Public Sub New()
@@ -569,8 +567,7 @@ Public NotInheritable Class Medication
             ''' Always False, so this check never makes the property read-only.
             ''' </summary>
             Private Shared Function _MedicationNo_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             ''' <summary>
@@ -605,8 +602,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _UserNo_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _UserNo_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -628,8 +624,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _DoctorNo_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _DoctorNo_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -651,8 +646,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _PrescribedDate_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _PrescribedDate_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -681,8 +675,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _PrescriptionRequired_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _PrescriptionRequired_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -707,8 +700,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _MedicationName_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _MedicationName_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -730,8 +722,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _MedicationForm_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _MedicationForm_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -753,8 +744,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _MedicationStrength_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _MedicationStrength_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -776,8 +766,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _MedicationQuantity_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _MedicationQuantity_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -799,8 +788,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _MedicationDosage_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _MedicationDosage_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -822,8 +810,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _Previous_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _Previous_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)
@@ -845,8 +832,7 @@ Public NotInheritable Class Medication
             End Sub
 
             Private Shared Function _patient_ComputeIsReadOnly(ByVal e As Medication) As Boolean
-                Dim result As Boolean = False
-                Return result
+                Return False
             End Function
 
             Private Shared Sub _patient_Validate(ByVal e As Medication, ByVal r As Microsoft.LightSwitch.EntityValidationResultsBuilder)

@@ -48,8 +48,7 @@ Partial Public NotInheritable Class Patient
         ''' added here.
         ''' </summary>
         Private Shared Function __Patient_AllowSaveWithErrors(ByVal e As Patient) As Boolean
-            Dim __result As Boolean = False
-            Return __result
+            Return False
         End Function
 #End Region
 

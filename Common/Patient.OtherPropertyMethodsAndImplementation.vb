@@ -40,8 +40,7 @@ Partial Public NotInheritable Class Patient
             Private Shared Function _dvacat_ComputeIsReadOnly(e As Patient) As Boolean
                 ' This is always False, so dvacat is editable in every entity state and e is
                 ' never consulted. Any rule that should lock the field has to be written here.
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -74,8 +73,7 @@ Partial Public NotInheritable Class Patient
 
             Private Shared Function _hccpensno_ComputeIsReadOnly(e As Patient) As Boolean
                 ' This is always False, so hccpensno is never read-only.
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -103,8 +101,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _hccpensexp_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -132,8 +129,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _ethnicityno_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _ethnicityno_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -158,8 +154,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _occupation_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _occupation_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -182,8 +177,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _usualdoctoruserno_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _usualdoctoruserno_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -208,8 +202,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _doctorid_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _doctorid_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -232,8 +225,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _doctorno_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _doctorno_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -256,8 +248,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _healthfundno_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _healthfundno_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -281,8 +272,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _fundmember_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _fundmember_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -305,8 +295,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _fundupi_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _fundupi_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -329,8 +318,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _maritalstatus_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _maritalstatus_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -354,8 +342,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _labourforcestatus_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _labourforcestatus_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -381,8 +368,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _privacycontact_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _privacycontact_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -407,8 +393,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _privacynotes_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _privacynotes_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -432,8 +417,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _notes_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _notes_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -457,8 +441,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _notes2_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _notes2_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -481,8 +464,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _notes3_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _notes3_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -505,8 +487,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _notes4_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _notes4_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -529,8 +510,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _notes5_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _notes5_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -553,8 +533,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _nextofkinrelationshipno_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _nextofkinrelationshipno_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -578,8 +557,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _nextofkin_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _nextofkin_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -603,8 +581,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _nextofkinstreet1_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _nextofkinstreet1_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -628,8 +605,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _nextofkinstreet2_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _nextofkinstreet2_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -652,8 +628,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _nextofkinsuburb_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _nextofkinsuburb_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -679,8 +654,7 @@ Partial Public NotInheritable Class Patient
             Private Shared Function _nextofkinpostcode_ComputeIsReadOnly(e As Patient) As Boolean
                 ' This is always False, so the postcode stays editable even when other
                 ' next-of-kin fields are empty.
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             ''' <summary>
@@ -708,8 +682,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _nextofkinphone_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _nextofkinphone_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -733,8 +706,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employer_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employer_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -756,8 +728,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employerstreet1_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employerstreet1_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -779,8 +750,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employerstreet2_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employerstreet2_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -802,8 +772,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employersuburb_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employersuburb_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -825,8 +794,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employerpostcode_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employerpostcode_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -848,8 +816,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employerphone_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employerphone_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -871,8 +838,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _employercontact_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _employercontact_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -894,8 +860,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _photo_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _photo_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -917,8 +882,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _firstvisit_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _firstvisit_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -940,8 +904,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _createdate_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _createdate_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -963,8 +926,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _createdby_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _createdby_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -986,8 +948,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _lastmodifieddate_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _lastmodifieddate_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -1009,8 +970,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _lastmodifiedby_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _lastmodifiedby_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -1032,8 +992,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _isActive_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _isActive_Validate(e As Patient, r As EntityValidationResultsBuilder)
@@ -1093,8 +1052,7 @@ Partial Public NotInheritable Class Patient
             End Sub
 
             Private Shared Function _Patient_More_ComputeIsReadOnly(e As Patient) As Boolean
-                Dim c As Boolean = False
-                Return c
+                Return False
             End Function
 
             Private Shared Sub _Patient_More_Validate(e As Patient, r As EntityValidationResultsBuilder)

@@ -31,8 +31,7 @@ Partial Public NotInheritable Class Patient
             ''' this set only reads it.
             ''' </summary>
             Private Shared Function _patientno_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' Adds no results to r, so patientno has no per-field rule at this level.
@@ -60,8 +59,7 @@ Partial Public NotInheritable Class Patient
             ''' Always returns False, so surname stays editable in every entity state.
             ''' </summary>
             Private Shared Function _surname_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' Adds nothing to r, so an empty or Nothing surname is not rejected at this level.
@@ -91,8 +89,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._givennames, sf)
             End Sub
             Private Shared Function _givennames_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _givennames_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -110,8 +107,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._firstname, sf)
             End Sub
             Private Shared Function _firstname_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _firstname_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -129,8 +125,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._middlename, sf)
             End Sub
             Private Shared Function _middlename_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _middlename_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -148,8 +143,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._salutation, sf)
             End Sub
             Private Shared Function _salutation_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _salutation_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -167,8 +161,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._prefname, sf)
             End Sub
             Private Shared Function _prefname_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _prefname_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -186,8 +179,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._street1, sf)
             End Sub
             Private Shared Function _street1_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _street1_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -205,8 +197,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._street2, sf)
             End Sub
             Private Shared Function _street2_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _street2_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -224,8 +215,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._suburb, sf)
             End Sub
             Private Shared Function _suburb_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _suburb_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -243,8 +233,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._postcode, sf)
             End Sub
             Private Shared Function _postcode_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _postcode_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -276,8 +265,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._mailingname, sf)
             End Sub
             Private Shared Function _mailingname_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _mailingname_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -295,8 +283,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._mailingstreet1, sf)
             End Sub
             Private Shared Function _mailingstreet1_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _mailingstreet1_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -314,8 +301,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._mailingstreet2, sf)
             End Sub
             Private Shared Function _mailingstreet2_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _mailingstreet2_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -333,8 +319,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._mailingsuburb, sf)
             End Sub
             Private Shared Function _mailingsuburb_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _mailingsuburb_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -352,8 +337,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._mailingpostcode, sf)
             End Sub
             Private Shared Function _mailingpostcode_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _mailingpostcode_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -384,8 +368,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._phoneh, sf)
             End Sub
             Private Shared Function _phoneh_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _phoneh_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -403,8 +386,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._phonew, sf)
             End Sub
             Private Shared Function _phonew_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _phonew_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -422,8 +404,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._phonem, sf)
             End Sub
             Private Shared Function _phonem_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _phonem_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -441,8 +422,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._phonef, sf)
             End Sub
             Private Shared Function _phonef_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _phonef_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -460,8 +440,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._email, sf)
             End Sub
             Private Shared Function _email_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' Adds no results, so no email format is checked here; any string or Nothing is
@@ -483,8 +462,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._sex, sf)
             End Sub
             Private Shared Function _sex_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' Adds no results, so sex is not limited to a fixed set of values at this level;
@@ -510,8 +488,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._dob, sf)
             End Sub
             Private Shared Function _dob_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' Adds no results. No ordering between dob and death is enforced at this level,
@@ -542,8 +519,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._death, sf)
             End Sub
             Private Shared Function _death_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' As with dob, a death date of any value, including one earlier than dob, adds no
@@ -572,8 +548,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._medicareno, sf)
             End Sub
             Private Shared Function _medicareno_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             ''' <summary>
             ''' Adds no results, so no length or digit check applies to medicareno here.
@@ -594,8 +569,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._medicareexp, sf)
             End Sub
             Private Shared Function _medicareexp_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _medicareexp_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -616,8 +590,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._subnum, sf)
             End Sub
             Private Shared Function _subnum_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _subnum_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -642,8 +615,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._dvano, sf)
             End Sub
             Private Shared Function _dvano_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _dvano_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
@@ -664,8 +636,7 @@ Partial Public NotInheritable Class Patient
                 c.Invoke(d, d._dvaexp, sf)
             End Sub
             Private Shared Function _dvaexp_ComputeIsReadOnly(e As LightSwitchApplication.Patient) As Boolean
-                Dim r As Boolean = False
-                Return r
+                Return False
             End Function
             Private Shared Sub _dvaexp_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub

@@ -317,8 +317,7 @@ Public NotInheritable Class Patient_More
         ''' Always False, for every record. The answer does not depend on the entity passed in.
         ''' </summary>
         Private Shared Function __Patient_More_AllowSaveWithErrors(ByVal e As Patient_More) As Boolean
-            Dim c As Boolean = false
-            Return c
+            Return False
         End Function
 
         ''' <summary>
@@ -525,8 +524,7 @@ Public NotInheritable Class Patient_More
             ''' state of the entity.
             ''' </summary>
             Private Shared Function _patientno_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             ''' <summary>
@@ -566,8 +564,7 @@ Public NotInheritable Class Patient_More
             ''' fields stay editable.
             ''' </summary>
             Private Shared Function _CautionNote_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             ''' <summary>
@@ -593,8 +590,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _BloodType_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _BloodType_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -616,8 +612,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _SmokingStatus_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _SmokingStatus_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -631,7 +626,6 @@ Public NotInheritable Class Patient_More
                 ' Stored as given, Nothing included. Only the two date properties convert
                 ' their value before storing.
                 d.ImplementationEntity.SmokingStatus = v
-                Dim ua As Global.System.Nullable(Of Boolean)
             End Sub
             
             Private Shared Sub _SmokingStatus_OnValueChanged(ByVal e As Patient_More)
@@ -642,8 +636,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _SmokingPerDay_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _SmokingPerDay_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -655,7 +648,6 @@ Public NotInheritable Class Patient_More
             
             Private Shared Sub _SmokingPerDay_SetImplementationValue(ByVal d As DetailsClass, ByVal v As Global.System.Nullable(Of Integer))
                 d.ImplementationEntity.SmokingPerDay = v
-                Dim ua As Global.System.Nullable(Of Integer)
             End Sub
             
             Private Shared Sub _SmokingPerDay_OnValueChanged(ByVal e As Patient_More)
@@ -666,8 +658,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _SmokingNotes_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _SmokingNotes_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -689,8 +680,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _DrinksAlcohol_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _DrinksAlcohol_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -702,7 +692,6 @@ Public NotInheritable Class Patient_More
             
             Private Shared Sub _DrinksAlcohol_SetImplementationValue(ByVal d As DetailsClass, ByVal v As Global.System.Nullable(Of Boolean))
                 d.ImplementationEntity.DrinksAlcohol = v
-                Dim ua As Global.System.Nullable(Of Boolean)
             End Sub
             
             Private Shared Sub _DrinksAlcohol_OnValueChanged(ByVal e As Patient_More)
@@ -713,8 +702,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _DrinksPerWeek_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _DrinksPerWeek_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -726,7 +714,6 @@ Public NotInheritable Class Patient_More
             
             Private Shared Sub _DrinksPerWeek_SetImplementationValue(ByVal d As DetailsClass, ByVal v As Global.System.Nullable(Of Integer))
                 d.ImplementationEntity.DrinksPerWeek = v
-                Dim ua As Global.System.Nullable(Of Integer)
             End Sub
             
             Private Shared Sub _DrinksPerWeek_OnValueChanged(ByVal e As Patient_More)
@@ -737,8 +724,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _DrinksNote_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _DrinksNote_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -760,8 +746,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _Lactating_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _Lactating_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -773,7 +758,6 @@ Public NotInheritable Class Patient_More
             
             Private Shared Sub _Lactating_SetImplementationValue(ByVal d As DetailsClass, ByVal v As Global.System.Nullable(Of Boolean))
                 d.ImplementationEntity.Lactating = v
-                Dim ua As Global.System.Nullable(Of Boolean)
             End Sub
             
             Private Shared Sub _Lactating_OnValueChanged(ByVal e As Patient_More)
@@ -784,8 +768,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _LastPAPDate_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _LastPAPDate_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -799,7 +782,6 @@ Public NotInheritable Class Patient_More
                 ' TruncateDate runs on every write, including Nothing, so it must accept a
                 ' Nullable Date. Reads return the converted value, not the one assigned.
                 d.ImplementationEntity.LastPAPDate = Global.Microsoft.LightSwitch.Details.Framework.Base.BusinessDetails(Of Patient_More, DetailsClass).TruncateDate(v)
-                Dim ua As Global.System.Nullable(Of Date)
             End Sub
             
             Private Shared Sub _LastPAPDate_OnValueChanged(ByVal e As Patient_More)
@@ -810,8 +792,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _LastBloodSugarTestDate_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _LastBloodSugarTestDate_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)
@@ -825,7 +806,6 @@ Public NotInheritable Class Patient_More
                 ' Same conversion as LastPAPDate. Both date fields are stored in the same
                 ' form.
                 d.ImplementationEntity.LastBloodSugarTestDate = Global.Microsoft.LightSwitch.Details.Framework.Base.BusinessDetails(Of Patient_More, DetailsClass).TruncateDate(v)
-                Dim ua As Global.System.Nullable(Of Date)
             End Sub
             
             Private Shared Sub _LastBloodSugarTestDate_OnValueChanged(ByVal e As Patient_More)
@@ -836,8 +816,7 @@ Public NotInheritable Class Patient_More
             End Sub
             
             Private Shared Function _Patient_ComputeIsReadOnly(ByVal e As Patient_More) As Boolean
-                Dim r As Boolean = false
-                Return r
+                Return False
             End Function
             
             Private Shared Sub _Patient_Validate(ByVal e As Patient_More, ByVal r As EntityValidationResultsBuilder)

@@ -321,43 +321,39 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Patients_CanInsert(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Insert entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Insert entities
             ' Always True, and d is never read, so every caller may insert Patients. Returning
             ' False turns off Patients inserts for everyone. A per-user decision has only d to
             ' work from.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be updated in the Patients EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Patients_CanUpdate(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Update entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Update entities
             ' Always True, so every caller may update any Patient.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be deleted from the Patients EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Patients_CanDelete(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Delete entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Delete entities
             ' Always True, so every caller may delete any Patient.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be returned from the Patients EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the read operation</returns>
         Private Shared Function Patients_CanRead(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to query for entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to query for entities
             ' Always True, so every caller may read Patients. This is the check that lets the
             ' three Patients queries return rows at all.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Wired into the Inserting slot. The empty body leaves each new Patient exactly as
@@ -396,40 +392,36 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Allergies_CanInsert(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Insert entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Insert entities
             ' Always True, so every caller may insert Allergies.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be updated in the Allergies EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Allergies_CanUpdate(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Update entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Update entities
             ' Always True, so every caller may update any Allergy.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be deleted from the Allergies EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Allergies_CanDelete(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Delete entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Delete entities
             ' Always True, so every caller may delete any Allergy.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be returned from the Allergies EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the read operation</returns>
         Private Shared Function Allergies_CanRead(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to query for entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to query for entities
             ' Always True, so every caller may read Allergies.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' The Allergies change hooks are all empty. Each entity is left as submitted at every
@@ -458,39 +450,35 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function DoctorDetails_CanInsert(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Insert entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Insert entities
             ' Always True. The same holds for CanUpdate, CanDelete and CanRead of
             ' DoctorDetails below, so every caller has all four rights on that set.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be updated in the DoctorDetails EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function DoctorDetails_CanUpdate(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Update entities
-            Dim result As Boolean = True
-            Return result
+            ' Return False if the current user should not be able to Update entities
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be deleted from the DoctorDetails EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function DoctorDetails_CanDelete(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Delete entities
-            Dim result As Boolean = True
-            Return result
+            ' Return False if the current user should not be able to Delete entities
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be returned from the DoctorDetails EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the read operation</returns>
         Private Shared Function DoctorDetails_CanRead(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to query for entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to query for entities
             ' Always True, so every caller may read DoctorDetails.
-            Return result
+            Return True
         End Function
         Private Shared Sub DoctorDetails_Inserting(ByVal d As MEDDEXDataService, ByVal entity As DoctorDetail)
         End Sub
@@ -516,38 +504,34 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Patient_Mores_CanInsert(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Insert entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Insert entities
             ' Always True. The same holds for the other three Patient_Mores checks below.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be updated in the Patient_Mores EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Patient_Mores_CanUpdate(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Update entities
-            Dim result As Boolean = True
-            Return result
+            ' Return False if the current user should not be able to Update entities
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be deleted from the Patient_Mores EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Patient_Mores_CanDelete(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Delete entities
-            Dim result As Boolean = True
-            Return result
+            ' Return False if the current user should not be able to Delete entities
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be returned from the Patient_Mores EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the read operation</returns>
         Private Shared Function Patient_Mores_CanRead(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to query for entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to query for entities
             ' Always True, so every caller may read Patient_Mores.
-            Return result
+            Return True
         End Function
         Private Shared Sub Patient_Mores_Inserting(ByVal d As MEDDEXDataService, ByVal entity As Patient_More)
         End Sub
@@ -573,38 +557,34 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Medications_CanInsert(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Insert entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to Insert entities
             ' Always True. The same holds for the other three Medications checks below.
-            Return result
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be updated in the Medications EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Medications_CanUpdate(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Update entities
-            Dim result As Boolean = True
-            Return result
+            ' Return False if the current user should not be able to Update entities
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be deleted from the Medications EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the operation</returns>
         Private Shared Function Medications_CanDelete(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to Delete entities
-            Dim result As Boolean = True
-            Return result
+            ' Return False if the current user should not be able to Delete entities
+            Return True
         End Function
         ''' <summary>
         ''' Determines whether any entity can be returned from the Medications EntitySet.
         ''' </summary>
         ''' <returns>Whether the user is approved for the read operation</returns>
         Private Shared Function Medications_CanRead(ByVal d As MEDDEXDataService) As Boolean
-            ' Set to False if the current user should not be able to query for entities
-            Dim result As Boolean = True
+            ' Return False if the current user should not be able to query for entities
             ' Always True, so every caller may read Medications.
-            Return result
+            Return True
         End Function
         Private Shared Sub Medications_Inserting(ByVal d As MEDDEXDataService, ByVal entity As Medication)
         End Sub
@@ -686,8 +666,7 @@ Public NotInheritable Class MEDDEXDataService
             ' argValues(1) must hold an IQueryable(Of Patient). Any other element type makes
             ' CType throw InvalidCastException. A shorter array throws
             ' IndexOutOfRangeException, and a Nothing array throws NullReferenceException.
-            Dim query As IQueryable(Of Patient) = CType(argValues(1), IQueryable(Of Patient))
-            Return query
+            Return CType(argValues(1), IQueryable(Of Patient))
         End Function
         Private Shared Function Patients_SingleOrDefault_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -703,8 +682,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' would narrow only the SingleOrDefault query.
         ''' </summary>
         Private Shared Function Patients_SingleOrDefault_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Patient) = CType(argValues(1), IQueryable(Of Patient))
-            Return query
+            Return CType(argValues(1), IQueryable(Of Patient))
         End Function
         Private Shared Function Patients_All_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -721,8 +699,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         Private Shared Function Patients_All_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
             ' Returned unfiltered, so Patients_All yields every Patient the store holds.
-            Dim query As IQueryable(Of Patient) = CType(argValues(0), IQueryable(Of Patient))
-            Return query
+            Return CType(argValues(0), IQueryable(Of Patient))
         End Function
         ''' <summary>
         ''' The pass-through CanExecute pattern repeats for every query below. None of them adds
@@ -744,8 +721,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         Private Shared Function Allergies_Single_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
             ' Returned unchanged, so the query runs with no extra filter.
-            Dim query As IQueryable(Of Allergy) = CType(argValues(2), IQueryable(Of Allergy))
-            Return query
+            Return CType(argValues(2), IQueryable(Of Allergy))
         End Function
         Private Shared Function Allergies_SingleOrDefault_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -760,8 +736,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Also reads index 2, matching Allergies_Single.
         ''' </summary>
         Private Shared Function Allergies_SingleOrDefault_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Allergy) = CType(argValues(2), IQueryable(Of Allergy))
-            Return query
+            Return CType(argValues(2), IQueryable(Of Allergy))
         End Function
         Private Shared Function Allergies_All_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -777,8 +752,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' row is returned.
         ''' </summary>
         Private Shared Function Allergies_All_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Allergy) = CType(argValues(0), IQueryable(Of Allergy))
-            Return query
+            Return CType(argValues(0), IQueryable(Of Allergy))
         End Function
         Private Shared Function DoctorDetails_Single_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -796,8 +770,7 @@ Public NotInheritable Class MEDDEXDataService
         Private Shared Function DoctorDetails_Single_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
             ' If argValues(2) is not an IQueryable(Of DoctorDetail), CType throws
             ' InvalidCastException before any query runs.
-            Dim query As IQueryable(Of DoctorDetail) = CType(argValues(2), IQueryable(Of DoctorDetail))
-            Return query
+            Return CType(argValues(2), IQueryable(Of DoctorDetail))
         End Function
         Private Shared Function DoctorDetails_SingleOrDefault_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -812,8 +785,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Index 2, the same as DoctorDetails_Single.
         ''' </summary>
         Private Shared Function DoctorDetails_SingleOrDefault_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of DoctorDetail) = CType(argValues(2), IQueryable(Of DoctorDetail))
-            Return query
+            Return CType(argValues(2), IQueryable(Of DoctorDetail))
         End Function
         Private Shared Function DoctorDetails_All_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -828,8 +800,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Index 0. Returned unfiltered, so every DoctorDetail row is returned.
         ''' </summary>
         Private Shared Function DoctorDetails_All_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of DoctorDetail) = CType(argValues(0), IQueryable(Of DoctorDetail))
-            Return query
+            Return CType(argValues(0), IQueryable(Of DoctorDetail))
         End Function
         Private Shared Function Patient_Mores_Single_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -846,8 +817,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' </summary>
         Private Shared Function Patient_Mores_Single_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
             ' Returned unchanged. Filtering added here applies only to Patient_Mores_Single.
-            Dim query As IQueryable(Of Patient_More) = CType(argValues(1), IQueryable(Of Patient_More))
-            Return query
+            Return CType(argValues(1), IQueryable(Of Patient_More))
         End Function
         Private Shared Function Patient_Mores_SingleOrDefault_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -862,8 +832,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Index 1, the same as Patient_Mores_Single.
         ''' </summary>
         Private Shared Function Patient_Mores_SingleOrDefault_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Patient_More) = CType(argValues(1), IQueryable(Of Patient_More))
-            Return query
+            Return CType(argValues(1), IQueryable(Of Patient_More))
         End Function
         Private Shared Function Patient_Mores_All_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -878,8 +847,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Index 0. Returned unfiltered, so every Patient_More row is returned.
         ''' </summary>
         Private Shared Function Patient_Mores_All_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Patient_More) = CType(argValues(0), IQueryable(Of Patient_More))
-            Return query
+            Return CType(argValues(0), IQueryable(Of Patient_More))
         End Function
         Private Shared Function Medications_Single_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -896,8 +864,7 @@ Public NotInheritable Class MEDDEXDataService
         Private Shared Function Medications_Single_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
             ' If argValues(1) is not an IQueryable(Of Medication), CType throws
             ' InvalidCastException.
-            Dim query As IQueryable(Of Medication) = CType(argValues(1), IQueryable(Of Medication))
-            Return query
+            Return CType(argValues(1), IQueryable(Of Medication))
         End Function
         Private Shared Function Medications_SingleOrDefault_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -912,8 +879,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Index 1, the same as Medications_Single.
         ''' </summary>
         Private Shared Function Medications_SingleOrDefault_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Medication) = CType(argValues(1), IQueryable(Of Medication))
-            Return query
+            Return CType(argValues(1), IQueryable(Of Medication))
         End Function
         Private Shared Function Medications_All_CanExecute(ByVal d As MEDDEXDataService, ByVal result As Boolean) As Boolean
             Return result
@@ -928,8 +894,7 @@ Public NotInheritable Class MEDDEXDataService
         ''' Index 0. Returned unfiltered, so every Medication row is returned.
         ''' </summary>
         Private Shared Function Medications_All_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
-            Dim query As IQueryable(Of Medication) = CType(argValues(0), IQueryable(Of Medication))
-            Return query
+            Return CType(argValues(0), IQueryable(Of Medication))
         End Function
 
 #End Region
