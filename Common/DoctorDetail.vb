@@ -10,7 +10,7 @@ Public NotInheritable Class DoctorDetail
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),
      System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
     Public Sub New()
-        Me.New(CType(Nothing, Microsoft.LightSwitch.Framework.EntitySet(Of DoctorDetail)))
+        Me.New(Nothing)
     End Sub
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0"),

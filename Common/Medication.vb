@@ -12,7 +12,7 @@ Public NotInheritable Class Medication
     Public Sub New()
         ' Builds an instance not attached to any entity set. The same details initialization
         ' as the one-argument constructor still runs, because this call goes through it.
-        Me.New(CType(Nothing, Microsoft.LightSwitch.Framework.EntitySet(Of Medication)))
+        Me.New(Nothing)
     End Sub
 
     <System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0"),

@@ -11,9 +11,8 @@ Partial Public NotInheritable Class Patient
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0")>
     Public Sub New()
-        ' The parameterless constructor passes Nothing as the entity set. The CType gives that
-        ' Nothing the EntitySet(Of Patient) type, so the call is bound to the overload below.
-        Me.New(CType(Nothing, Global.Microsoft.LightSwitch.Framework.EntitySet(Of Patient)))
+        ' The parameterless constructor passes Nothing as the entity set to the overload below.
+        Me.New(Nothing)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>

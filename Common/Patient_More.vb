@@ -17,9 +17,7 @@ Public NotInheritable Class Patient_More
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         ' Passes Nothing as the entity set, so an instance built this way starts with no set.
-        ' The cast picks the EntitySet overload; a bare Nothing would leave the overload
-        ' choice unclear.
-        Me.New(CType(Nothing, Global.Microsoft.LightSwitch.Framework.EntitySet(Of Patient_More)))
+        Me.New(Nothing)
     End Sub
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.LightSwitch.BuildTasks.CodeGen", "10.0.0.0"),  _
