@@ -202,10 +202,10 @@ Public Class MEDDEXData
         Shared Sub New()
             ' This read is here to start the initialisation of MethodSetProperties. The value
             ' stored in the local plays no further part.
-            Dim c As Global.Microsoft.LightSwitch.Details.Framework.CreateScalarQueryMethod(Of MEDDEXData, MEDDEXData.DetailsClass, Patient).Entry = MEDDEXData.DetailsClass.MethodSetProperties.Patients_Single
+            Dim initializeMethodEntry As Global.Microsoft.LightSwitch.Details.Framework.CreateScalarQueryMethod(Of MEDDEXData, MEDDEXData.DetailsClass, Patient).Entry = MEDDEXData.DetailsClass.MethodSetProperties.Patients_Single
             ' This does the same for PropertySetProperties. Reading Patients initialises all
             ' five entity set entries declared beside it.
-            Dim d As Global.Microsoft.LightSwitch.Details.Framework.DataServiceEntitySetProperty(Of MEDDEXData, MEDDEXData.DetailsClass, Patient).Entry = MEDDEXData.DetailsClass.PropertySetProperties.Patients
+            Dim initializeSetEntry As Global.Microsoft.LightSwitch.Details.Framework.DataServiceEntitySetProperty(Of MEDDEXData, MEDDEXData.DetailsClass, Patient).Entry = MEDDEXData.DetailsClass.PropertySetProperties.Patients
         End Sub
 
         ''' <summary>

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class Patient
             ' initialize when DetailsClass is first used, so the property entries exist before any
             ' PropertySet getter asks for them. The local itself is only the vehicle for the read;
             ' removing the line removes that ordering.
-            Dim model As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Patient, Patient.DetailsClass, Integer).Entry = PropertySetProperties.patientno
+            Dim initializeEntry As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Patient, Patient.DetailsClass, Integer).Entry = PropertySetProperties.patientno
         End Sub
 #Region "Private Methods"
 
@@ -31,15 +31,15 @@ Partial Public NotInheritable Class Patient
         ''' Patient is built against the set that asked for it; this factory does no null check of
         ''' its own.
         ''' </summary>
-        Private Shared Function __Patient_CreateNew(ByVal es As Microsoft.LightSwitch.Framework.EntitySet(Of Patient)) As Patient
-            Return New Patient(es)
+        Private Shared Function __Patient_CreateNew(ByVal entitySet As Microsoft.LightSwitch.Framework.EntitySet(Of Patient)) As Patient
+            Return New Patient(entitySet)
         End Function
 
         ''' <summary>
         ''' The body is empty, so creating a Patient through this entry does nothing beyond what the
         ''' constructor in __Patient_CreateNew does.
         ''' </summary>
-        Private Shared Sub __Patient_Created(ByVal e As Patient)
+        Private Shared Sub __Patient_Created(ByVal entity As Patient)
         End Sub
 
         ''' <summary>
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class Patient
         ''' or not, this check never allows saving with errors; any per-record rule would have to be
         ''' added here.
         ''' </summary>
-        Private Shared Function __Patient_AllowSaveWithErrors(ByVal e As Patient) As Boolean
+        Private Shared Function __Patient_AllowSaveWithErrors(ByVal entity As Patient) As Boolean
             Return False
         End Function
 #End Region

@@ -293,28 +293,28 @@ Public NotInheritable Class Patient_More
             ' Reading this shared field forces the shared initializers of
             ' PropertySetProperties to run. All property entries then exist by the time
             ' DetailsClass is used. The local itself is not used after this.
-            Dim c As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Patient_More, Patient_More.DetailsClass, Integer).Entry = Patient_More.DetailsClass.PropertySetProperties.patientno
+            Dim initializeEntry As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Patient_More, Patient_More.DetailsClass, Integer).Entry = Patient_More.DetailsClass.PropertySetProperties.patientno
         End Sub
         
         ''' <summary>
         ''' Factory given to the Entry. It always builds a new instance in the passed set, which
         ''' may be Nothing.
         ''' </summary>
-        Private Shared Function __Patient_More_CreateNew(ByVal es As Global.Microsoft.LightSwitch.Framework.EntitySet(Of Patient_More)) As Patient_More
-            Return New Patient_More(es)
+        Private Shared Function __Patient_More_CreateNew(ByVal entitySet As Global.Microsoft.LightSwitch.Framework.EntitySet(Of Patient_More)) As Patient_More
+            Return New Patient_More(entitySet)
         End Function
         
         ''' <summary>
         ''' Called after creation. It has no body, so a new record starts with default values
         ''' only: 0 for patientno and Nothing for the rest.
         ''' </summary>
-        Private Shared Sub __Patient_More_Created(ByVal e As Patient_More)
+        Private Shared Sub __Patient_More_Created(ByVal entity As Patient_More)
         End Sub
         
         ''' <summary>
         ''' Always False, for every record. The answer does not depend on the entity passed in.
         ''' </summary>
-        Private Shared Function __Patient_More_AllowSaveWithErrors(ByVal e As Patient_More) As Boolean
+        Private Shared Function __Patient_More_AllowSaveWithErrors(ByVal entity As Patient_More) As Boolean
             Return False
         End Function
 
