@@ -1,5 +1,5 @@
 ''' <summary>
-''' Client-side entity for one doctor detail record, keyed by doctorno and doctorid. Every
+''' Entity for one doctor detail record, keyed by doctorno and doctorid. Every
 ''' public property keeps its value in DetailsClass storage, not in a field. The class
 ''' itself only wires each property to its shared entry.
 ''' </summary>

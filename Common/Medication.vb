@@ -1,5 +1,5 @@
 ''' <summary>
-''' Client-side entity for one medication record. Every public property keeps its value in
+''' Entity for one medication record. Every public property keeps its value in
 ''' DetailsClass storage, not in a field. The class itself only wires each property to its
 ''' shared entry.
 ''' </summary>

@@ -155,7 +155,7 @@ Partial Public NotInheritable Class Patient
         Private _medicareno As Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Patient, Patient.DetailsClass, String).Data
 
         ''' <summary>
-        ''' The expiry dates for the concession and health-fund numbers are nullable independently
+        ''' The expiry dates for the Medicare, DVA and concession numbers are nullable independently
         ''' of the numbers they belong to. A number can be present with no expiry, or the reverse.
         ''' </summary>
         <System.Diagnostics.DebuggerBrowsableAttribute([System].Diagnostics.DebuggerBrowsableState.Never)> _

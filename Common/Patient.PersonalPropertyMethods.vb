@@ -9,8 +9,8 @@ Partial Public NotInheritable Class Patient
         Partial Friend Class PropertySetProperties
 
             ''' <summary>
-            ''' This class keeps one group of shared members per field. Each group has a stub
-            ''' that binds the field's storage, a read-only rule, a validation hook, a getter, a
+            ''' This class keeps one group of shared members per property. A storage field's group
+            ''' has a stub that binds its storage, a read-only rule, a validation hook, a getter, a
             ''' setter for all but patientno, and a change hook. The empty constructor is marked
             ''' DebuggerNonUserCode, so a debugger set to Just My Code steps over it.
             ''' </summary>
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class Patient
             Private Shared Sub _patientno_Validate(e As LightSwitchApplication.Patient, r As Global.Microsoft.LightSwitch.EntityValidationResultsBuilder)
             End Sub
             ''' <summary>
-            ''' Unlike every other field in this set, patientno only has a getter here. Changes
+            ''' Unlike every other storage field in this set, patientno only has a getter here. Changes
             ''' to it do not pass through a setter in this class.
             ''' </summary>
             Private Shared Function _patientno_GetImplementationValue(d As LightSwitchApplication.Patient.DetailsClass) As Integer

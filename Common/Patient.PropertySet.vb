@@ -209,7 +209,7 @@ Partial Public NotInheritable Class Patient
             End Property
             ''' <summary>
             ''' notes through notes5 are five String fields of one type that differ only by key.
-            ''' A renamed key in PropertySetProperties still compiles, so each accessor must
+            ''' Pointing one accessor at another note's key still compiles, so each accessor must
             ''' stay paired with its own key.
             ''' </summary>
             Public ReadOnly Property notes() As Global.Microsoft.LightSwitch.Details.Framework.EntityStorageProperty(Of Patient, DetailsClass, String)
@@ -402,9 +402,7 @@ Partial Public NotInheritable Class Patient
                 End Get
             End Property
             ''' <summary>
-            ''' The type is written in full as LightSwitchApplication.Patient_More because,
-            ''' inside this class, the bare name Patient_More binds to this property itself and
-            ''' not to the entity type. This is a reference property, so it points at one linked
+            ''' This is a reference property, so it points at one linked
             ''' record and is not a collection.
             ''' </summary>
             Public ReadOnly Property Patient_More() As Global.Microsoft.LightSwitch.Details.Framework.EntityReferenceProperty(Of Patient, DetailsClass, LightSwitchApplication.Patient_More)

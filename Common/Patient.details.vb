@@ -23,7 +23,7 @@ Partial Public NotInheritable Class Patient
     If dob.HasValue Then
       Dim years As Long = DateDiff(DateInterval.Year, CDate(dob), Now())
       ' DateDiff counts calendar-year boundaries, so someone born 31 December gets 1 on the next
-      ' 1 January; subtract one until this year's birthday has passed.
+      ' 1 January; subtract one if this year's birthday is still to come.
       If CDate(dob).AddYears(CInt(years)) > Now() Then years -= 1
       result = CInt(years)
     Else

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class Patient
             ''' setter, then change handler. patientno alone passes Nothing in the setter slot,
             ''' so it can be read through this entry but never written through it; every other
             ''' storage entry below supplies a setter. Its type is plain Int32, so unlike the
-            ''' other numeric fields here it can never hold Nothing.
+            ''' other numeric storage fields here it can never hold Nothing.
             ''' </summary>
             <DebuggerBrowsable(DebuggerBrowsableState.Never)>
             Public Shared ReadOnly patientno As EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Int32).Entry = New EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Int32).Entry("patientno", New DetailsStub(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Int32).Data)(AddressOf _patientno_Stub), New Func(Of Patient, Boolean)(AddressOf _patientno_ComputeIsReadOnly), New Action(Of Patient, EntityValidationResultsBuilder)(AddressOf _patientno_Validate), New Func(Of Patient.DetailsClass, Global.System.Int32)(AddressOf _patientno_GetImplementationValue), Nothing, New Action(Of Patient)(AddressOf _patientno_OnValueChanged))
@@ -153,8 +153,8 @@ Partial Public NotInheritable Class Patient
             ''' <summary>
             ''' dob is nullable, so it may be Nothing. Age below is a non-nullable Int32, so
             ''' whatever it returns for a patient with no dob is still a number, and callers
-            ''' cannot use Nothing to detect an unknown age. DateTime also carries a time of
-            ''' day, so comparisons of whole dates should go through .Date.
+            ''' cannot use Nothing to detect an unknown age. Its setter keeps only the day, so a
+            ''' stored dob has no time of day.
             ''' </summary>
             <DebuggerBrowsable(DebuggerBrowsableState.Never)>
             Public Shared ReadOnly dob As EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime)).Entry = New EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime)).Entry("dob", New DetailsStub(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime)).Data)(AddressOf _dob_Stub), New Func(Of Patient, Boolean)(AddressOf _dob_ComputeIsReadOnly), New Action(Of Patient, EntityValidationResultsBuilder)(AddressOf _dob_Validate), New Func(Of Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime))(AddressOf _dob_GetImplementationValue), New Action(Of Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime))(AddressOf _dob_SetImplementationValue), New Action(Of Patient)(AddressOf _dob_OnValueChanged))
@@ -393,7 +393,7 @@ Partial Public NotInheritable Class Patient
             Public Shared ReadOnly firstvisit As EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime)).Entry = New EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime)).Entry("firstvisit", New DetailsStub(Of Patient.DetailsClass, EntityStorageProperty(Of Patient, Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime)).Data)(AddressOf _firstvisit_Stub), New Func(Of Patient, Boolean)(AddressOf _firstvisit_ComputeIsReadOnly), New Action(Of Patient, EntityValidationResultsBuilder)(AddressOf _firstvisit_Validate), New Func(Of Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime))(AddressOf _firstvisit_GetImplementationValue), New Action(Of Patient.DetailsClass, Global.System.Nullable(Of Global.System.DateTime))(AddressOf _firstvisit_SetImplementationValue), New Action(Of Patient)(AddressOf _firstvisit_OnValueChanged))
             ''' <summary>
             ''' createdate, createdby, lastmodifieddate and lastmodifiedby have setters like
-            ''' every other storage field, so this entry does not itself block edits. Whether
+            ''' every storage field but patientno, so this entry does not itself block edits. Whether
             ''' they can be changed depends on what their ComputeIsReadOnly methods return.
             ''' </summary>
             <DebuggerBrowsable(DebuggerBrowsableState.Never)>

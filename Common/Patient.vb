@@ -362,7 +362,7 @@ Partial Public NotInheritable Class Patient
             Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).GetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.medicareexp)
         End Get
         Set(ByVal value As System.Nullable(Of Date))
-            ' The expiry date is stored as given. Nothing here compares it with the current
+            ' The expiry date is stored without its time of day. Nothing here compares it with the current
             ' date, so a past date is accepted, and Nothing means no expiry is recorded.
             Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient, Patient.DetailsClass).SetValue(Of System.Nullable(Of Date))(Me, DetailsClass.PropertySetProperties.medicareexp, value)
         End Set

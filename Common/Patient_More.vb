@@ -72,7 +72,7 @@ Public NotInheritable Class Patient_More
     Public Property CautionNote() As String
         Get
             ' Strings here may be Nothing or empty. No validation hook below rejects either,
-            ' and the two are not treated alike by this code.
+            ' and both are stored as given.
             Return Global.Microsoft.LightSwitch.Details.Framework.Base.EntityDetails(Of Patient_More, Patient_More.DetailsClass).GetValue(Of String)(Me, Patient_More.DetailsClass.PropertySetProperties.CautionNote)
         End Get
         Set

@@ -659,8 +659,8 @@ Public NotInheritable Class MEDDEXDataService
         Private Shared Sub Patients_Single_Failed(ByVal d As MEDDEXDataService, ByVal argValues() As Object, ByVal ex As System.Exception)
         End Sub
         ''' <summary>
-        ''' This is the one query hook that shapes the result. Whatever IQueryable it returns is
-        ''' the query that runs.
+        ''' Of a query's five hooks, PreprocessQuery alone shapes the result. Whatever IQueryable
+        ''' it returns is the query that runs.
         ''' </summary>
         Private Shared Function Patients_Single_PreprocessQuery(ByVal d As MEDDEXDataService, ByVal argValues() As Object) As IQueryable
             ' argValues(1) must hold an IQueryable(Of Patient). Any other element type makes
